@@ -1,6 +1,3 @@
-Imports SmartOffice.SmartRefactoring
-
-
 ''' <summary>
 ''' U_Class1 is docked Fill, so resizing this window resizes the workspace.
 ''' </summary>
